@@ -4,10 +4,11 @@
 Public NotInheritable Class ASTUpgrade
 
     ''' <summary>
-    ''' Disposing closes the dialog, so ShowDialog in Form1 returns.
+    ''' Closing ends the dialog, so ShowDialog in Form1 returns. Disposing it here instead leaves
+    ''' Form1 disabled under Mono.
     ''' </summary>
     Private Sub btnUpgradeOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpgradeOK.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>

@@ -327,10 +327,10 @@ Partial Public Class Form1
                 GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Tab, Char)})
                 GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Tab, Char)})
 
-                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Return, Char)})
-                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Return, Char)})
-                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Return, Char)})
-                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Return, Char)})
+                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Cr, Char)})
 
                 GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.NewLine, Char)})
                 GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.NewLine, Char)})
