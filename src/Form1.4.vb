@@ -14,9 +14,10 @@ Partial Public Class Form1
     Dim Trgt As StreamWriter
     Dim T1 As Thread
     ''' <summary>
-    ''' Writes only the flagged settings into C:\Temp\Patch.xml, runs the generator on it, copies
-    ''' the dated result to DirName, deletes both temp files and logs the creation. The changed
-    ''' flags are read here but never cleared, so calling it again resends the same changes.
+    ''' Writes only the flagged settings into Patch.xml in the TempFolder setting, runs the
+    ''' generator on it, copies the dated result to DirName, deletes both temp files and logs the
+    ''' creation. The changed flags are read here but never cleared, so calling it again resends
+    ''' the same changes.
     ''' </summary>
     Public Sub CreateXMLPath()
         Dim NowDate As Date
@@ -257,9 +258,9 @@ Partial Public Class Form1
         Else : SWTline4 = ""
         End If
 
-        ' The generator runs in C:\Temp and reads Patch.xml by relative name, so this path and the
-        ' working directory must change together. Any earlier Patch.xml is overwritten.
-        Trgt = New StreamWriter("C:\Temp\Patch.xml")
+        ' The generator runs in the TempFolder setting and reads Patch.xml by relative name, so this
+        ' path and the working directory must change together. Any earlier Patch.xml is overwritten.
+        Trgt = New StreamWriter(Path.Combine(My.Settings.TempFolder, "Patch.xml"))
         'Version Integer greater than 3.0.0.6, it is 3.0.0.9
         If VersionInteger >= 9 Then
             ' For version 9 and up, the fragments go out in this fixed order, which differs from
@@ -310,10 +311,10 @@ Partial Public Class Form1
         BuildName = "Spectra30_1_" & NameYR & "-" & NameMo & "-" & NameDay & "_" & NameHr & NameMin & ".PAT"
         p = New Process()
         Arguments = "Patch.xml "
-        FName = ToPath & "\" & BuildName
-        FromFile = "C:\Temp\" & BuildName
+        FName = Path.Combine(ToPath, BuildName)
+        FromFile = Path.Combine(My.Settings.TempFolder, BuildName)
         Dim startInfo As New ProcessStartInfo()
-        startInfo.WorkingDirectory = "C:\Temp"
+        startInfo.WorkingDirectory = My.Settings.TempFolder
         startInfo.FileName = "BlueDatGenerator.exe"
         ' The trailing space in Arguments separates Patch.xml from the output path, giving " -P
         ' Patch.xml C:\Temp\<name>".
@@ -338,19 +339,19 @@ Partial Public Class Form1
         Thread.Sleep(3000)
         ' Both temp files are deleted permanently, not sent to the Recycle Bin, so C:\Temp does
         ' not keep old packets or patches.
-        If fso.FileExists("C:\Temp\Patch.xml") Then
-            My.Computer.FileSystem.DeleteFile("C:\Temp\Patch.xml", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+        If fso.FileExists(Path.Combine(My.Settings.TempFolder, "Patch.xml")) Then
+            FileIO.FileSystem.DeleteFile(Path.Combine(My.Settings.TempFolder, "Patch.xml"), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         End If
         If fso.FileExists(FromFile) Then
-            My.Computer.FileSystem.DeleteFile(FromFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            FileIO.FileSystem.DeleteFile(FromFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         End If
 
         ' The log line is appended only when the shared log file already exists; this code never
         ' creates it. NowDate is the same moment used in the file name.
         AppendText = "PAT file created by " & UserNameOnly & " on " & NowDate
-        If System.IO.File.Exists("\\fileserver.example\SharedFiles\Engineering\Logs\PRISM.txt") Then
+        If System.IO.File.Exists(My.Settings.PatchLogFile) Then
             Dim sw As StreamWriter
-            sw = File.AppendText("\\fileserver.example\SharedFiles\Engineering\Logs\PRISM.txt")
+            sw = File.AppendText(My.Settings.PatchLogFile)
             sw.WriteLine(AppendText)
             sw.Close()
 

@@ -7,10 +7,10 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Loads a .nor backup. It copies the file to C:\Temp, unpacks it into C:\Temp\Extracted with
-    ''' BlueDatGenerator.exe, reads ControllerLog.csv, ConfigFile.xml and JobFile253.xml onto the
-    ''' form, and finally deletes the extracted files and the copy. The fixed C:\Temp paths must
-    ''' exist beforehand.
+    ''' Loads a .nor backup. It copies the file to the TempFolder setting, unpacks it into its
+    ''' Extracted folder with BlueDatGenerator.exe, reads ControllerLog.csv, ConfigFile.xml and
+    ''' JobFile253.xml onto the form, and finally deletes the extracted files and the copy. The
+    ''' temp folder and its Extracted folder must exist beforehand.
     ''' </summary>
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim OFD As New OpenFileDialog()
@@ -39,7 +39,7 @@ Partial Public Class Form1
                 fso = CreateObject("Scripting.FileSystemObject")
                 If fso.FileExists(OFD.FileName) Then
                     'Copy the NOR file to the c:\temp root folder 
-                    fso.CopyFile(OFD.FileName, "C:\Temp\" & NORFileName)
+                    fso.CopyFile(OFD.FileName, Path.Combine(My.Settings.TempFolder, NORFileName))
                 End If
 
                 System.Threading.Thread.Sleep(2000) 'Pause for 2 seconds
@@ -49,13 +49,13 @@ Partial Public Class Form1
                 Dim startInfo As ProcessStartInfo
                 Dim FileFromPath As String
                 Dim DirToPath As String
-                FileFromPath = "C:\Temp\" & NORFileName
+                FileFromPath = Path.Combine(My.Settings.TempFolder, NORFileName)
                 ' The spaces around the folder separate it from the other arguments. For example,
                 ' for Unit.nor the arguments become " -U  C:\Temp\Extracted\ C:\Temp\Unit.nor".
-                DirToPath = " C:\Temp\Extracted\ "
+                DirToPath = " " & Path.Combine(My.Settings.TempFolder, "Extracted") & Path.DirectorySeparatorChar & " "
 
                 startInfo = New ProcessStartInfo()
-                startInfo.WorkingDirectory = "C:\Temp"
+                startInfo.WorkingDirectory = My.Settings.TempFolder
 
                 startInfo.FileName = "BlueDatGenerator.exe"
 
@@ -84,15 +84,15 @@ Partial Public Class Form1
 
                 ' The log may be unpacked under either name. Copying it to ControllerLog.csv lets
                 ' the reader below use a single name.
-                If fso.FileExists("C:\Temp\Extracted\ControllerLog1.csv") Then
-                    fso.CopyFile("C:\Temp\Extracted\ControllerLog1.csv", "C:\Temp\Extracted\ControllerLog.csv")
+                If fso.FileExists(Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog1.csv")) Then
+                    fso.CopyFile(Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog1.csv"), Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog.csv"))
                 End If
 
                 Try
                     ' The first four lines are read in a fixed order: NXP app, NXP bootloader, ST
                     ' app and ST bootloader versions. If a line is missing, ReadLine returns
                     ' Nothing, Replace throws, and the Catch reports it.
-                    Using sr As New System.IO.StreamReader("C:\Temp\Extracted\ControllerLog.csv")
+                    Using sr As New System.IO.StreamReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog.csv"))
                         SoftwareVersion = sr.ReadLine
                         SoftwareVersion = SoftwareVersion.Replace("NXP App Version: ", "")
                         ShortVer = SoftwareVersion
@@ -230,7 +230,7 @@ Partial Public Class Form1
                 ' With XmlResolver set to Nothing, the reader does not fetch external DTDs or
                 ' entities named in the file. A missing ConfigFile.xml throws on the first Read,
                 ' outside the Try.
-                XmlReader = New XmlTextReader("C:\Temp\Extracted\ConfigFile.xml") With {.XmlResolver = Nothing}
+                XmlReader = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
                 Value = ""
 
                 ' The XML is flattened into text: each element becomes "<name>", each text node
@@ -353,10 +353,10 @@ Partial Public Class Form1
 
                 ' This second pass reads named settings straight from the elements instead of from
                 ' the flattened text.
-                If System.IO.File.Exists("C:\Temp\Extracted\ConfigFile.xml") Then
+                If System.IO.File.Exists(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) Then
 
                     Dim xmlreader2 As XmlReader
-                    xmlreader2 = New XmlTextReader("C:\Temp\Extracted\ConfigFile.xml") With {.XmlResolver = Nothing}
+                    xmlreader2 = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
 
                     ' Each element is matched by its own Name. ReadInnerXml moves the reader past
                     ' the end tag, so the If tests that follow in the same pass see the next node.
@@ -656,7 +656,7 @@ Partial Public Class Form1
                     Dim SWTSint_4 As Integer = 0
 
                     Dim xmlreader3 As XmlTextReader
-                    xmlreader3 = New XmlTextReader("C:\Temp\Extracted\JobFile253.xml") With {.XmlResolver = Nothing}
+                    xmlreader3 = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "JobFile253.xml")) With {.XmlResolver = Nothing}
                     Dim strXML2 As String = ""
 
                     ' The job file is scanned in the same flattened form. Values are taken in a
@@ -1027,16 +1027,16 @@ Partial Public Class Form1
                 Dim s2() As String
                 ' Only files are deleted, not subfolders. GetFiles throws if the Extracted folder
                 ' does not exist.
-                s2 = System.IO.Directory.GetFiles("C:\Temp\Extracted")
+                s2 = System.IO.Directory.GetFiles(Path.Combine(My.Settings.TempFolder, "Extracted"))
                 For Each foundFile In s2
-                    My.Computer.FileSystem.DeleteFile(foundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
+                    FileIO.FileSystem.DeleteFile(foundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
                         Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 Next
 
                 ' Only the copy in C:\Temp is removed. The selected backup file stays where it
                 ' was.
-                If fso.FileExists("C:\Temp\" & NORFileName) Then
-                    My.Computer.FileSystem.DeleteFile("C:\Temp\" & NORFileName, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
+                If fso.FileExists(Path.Combine(My.Settings.TempFolder, NORFileName)) Then
+                    FileIO.FileSystem.DeleteFile(Path.Combine(My.Settings.TempFolder, NORFileName), Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
                         Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 End If
             Else

@@ -97,8 +97,8 @@ Partial Public Class Form1
         Dim entry As String = "Program loaded by " & usrUsername & " on " & dtmStartTime
         ' AppendText would create a missing file, so this check means the log is only added to
         ' here, never created.
-        If System.IO.File.Exists("\\fileserver.example\SharedFiles\Engineering\UserA\PRISM.txt") Then
-            usageTrack = System.IO.File.AppendText("\\fileserver.example\SharedFiles\Engineering\UserA\PRISM.txt")
+        If System.IO.File.Exists(My.Settings.UsageLogFile) Then
+            usageTrack = System.IO.File.AppendText(My.Settings.UsageLogFile)
             usageTrack.WriteLine(entry)
             usageTrack.Close()
         Else

@@ -38,6 +38,33 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\Temp")> _
+        Public ReadOnly Property TempFolder() As String
+            Get
+                Return CType(Me("TempFolder"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("\\fileserver.example\SharedFiles\Engineering\UserA\PRISM.txt")> _
+        Public ReadOnly Property UsageLogFile() As String
+            Get
+                Return CType(Me("UsageLogFile"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("\\fileserver.example\SharedFiles\Engineering\Logs\PRISM.txt")> _
+        Public ReadOnly Property PatchLogFile() As String
+            Get
+                Return CType(Me("PatchLogFile"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
