@@ -107,6 +107,14 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Creates the temp folder and its Extracted folder, which File > Open .NOR file needs before a
+    ''' backup is opened. Folders that already exist are left as they are.
+    ''' </summary>
+    Private Sub Installer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Installer.Click
+        System.IO.Directory.CreateDirectory(System.IO.Path.Combine(My.Settings.TempFolder, "Extracted"))
+    End Sub
+
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
     End Sub
