@@ -7,7 +7,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs Prism as a user does on this machine: its settings point at folders of the test's own,
-''' and a timer on the test's thread answers each message box and file dialog that opens.
+''' and a timer on the program's thread answers each message box and file dialog that opens.
 ''' </summary>
 Friend Class Session
     Implements IDisposable
@@ -37,7 +37,7 @@ Friend Class Session
         Dim t As New Thread(Sub()
                                 Try
                                     Using s As New Session(logs)
-                                        s.RunProgram(steps, failure)
+                                        s.RunProgram(steps)
                                     End Using
                                 Catch ex As Exception
                                     failure = ex
@@ -50,7 +50,7 @@ Friend Class Session
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    Private Sub RunProgram(steps As Action(Of Session, Prism.Form1), ByRef failure As Exception)
+    Private Sub RunProgram(steps As Action(Of Session, Prism.Form1))
         Dim caught As Exception = Nothing
         Dim look As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler look.Tick, Sub()
@@ -67,7 +67,7 @@ Friend Class Session
                               End Sub
         look.Start()
         Global.Prism.My.MyApplication.Main(New String() {})
-        failure = caught
+        If caught IsNot Nothing Then ExceptionDispatchInfo.Capture(caught).Throw()
     End Sub
 
     Private Sub New(logs As Boolean)
@@ -90,9 +90,9 @@ Friend Class Session
     ''' <summary>
     ''' Makes a backup from the sample files of the given version, beside the test's folders.
     ''' </summary>
-    Public Function Backup(version As String, Optional name As String = "Unit.nor") As String
+    Public Function Backup(version As String) As String
         Dim data = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
-        Dim nor = Path.Combine(Folder, name)
+        Dim nor = Path.Combine(Folder, "Unit.nor")
         Using archive = ZipFile.Open(nor, ZipArchiveMode.Create)
             For Each f In Directory.GetFiles(data).Concat(Directory.GetFiles(Path.Combine(data, version)))
                 archive.CreateEntryFromFile(f, Path.GetFileName(f))
@@ -161,7 +161,7 @@ Friend Class Session
         Next
     End Sub
 
-    Public Shared Function Controls(parent As Control) As IEnumerable(Of Control)
+    Private Shared Function Controls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
     End Function
 
