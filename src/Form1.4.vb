@@ -321,20 +321,21 @@ Partial Public Class Form1
         startInfo.Arguments = " -P " & Arguments & FromFile
         startInfo.WindowStyle = ProcessWindowStyle.Hidden
         p.StartInfo = startInfo
-        ' Close only releases this handle; the generator keeps running. The two-second pause is
-        ' all the time it gets before its output is checked for.
+        ' The generator is waited for, so its output is checked for only once it has finished.
         p.Start()
+        p.WaitForExit()
         p.Close()
-        Thread.Sleep(2000)
 
         Dim fso As Object
         fso = CreateObject("Scripting.FileSystemObject")
 
-        ' The copy happens only if the generator has produced its output file by this point.
+        ' The copy happens only if the generator has produced its output file.
         If fso.FileExists(FromFile) Then
             fso.CopyFile(FromFile, FName)
+            MsgBox(FName & " was successfully created.", , "Patch file successfully created")
+        Else
+            MsgBox(FName & " could not be created.", , "Patch file not created")
         End If
-        MsgBox(FName & " was successfully created.", , "Patch file successfully created")
 
         Thread.Sleep(3000)
         ' Both temp files are deleted permanently, not sent to the Recycle Bin, so C:\Temp does
@@ -346,10 +347,11 @@ Partial Public Class Form1
             FileIO.FileSystem.DeleteFile(FromFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         End If
 
-        ' The log line is appended only when the shared log file already exists; this code never
-        ' creates it. NowDate is the same moment used in the file name.
+        ' The log line is appended only when the patch reached its destination and the shared log
+        ' file already exists; this code never creates it. NowDate is the same moment used in the
+        ' file name.
         AppendText = "PAT file created by " & UserNameOnly & " on " & NowDate
-        If System.IO.File.Exists(My.Settings.PatchLogFile) Then
+        If System.IO.File.Exists(My.Settings.PatchLogFile) And System.IO.File.Exists(FName) Then
             Dim sw As StreamWriter
             sw = File.AppendText(My.Settings.PatchLogFile)
             sw.WriteLine(AppendText)

@@ -25,7 +25,7 @@ Partial Public Class Form1
 
         If OFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
             'And it's a NOR file...
-            If Strings.Right(OFD.FileName, 3) = "nor" Then
+            If LCase(Strings.Right(OFD.FileName, 3)) = "nor" Then
                 LoadPath = Path.GetFullPath(OFD.FileName)
                 'Set variable to the selected NOR file name
                 NORFileName = Path.GetFileName(OFD.FileName)
@@ -50,8 +50,9 @@ Partial Public Class Form1
                 Dim FileFromPath As String
                 Dim DirToPath As String
                 FileFromPath = Path.Combine(My.Settings.TempFolder, NORFileName)
-                ' The spaces around the folder separate it from the other arguments. For example,
-                ' for Unit.nor the arguments become " -U  C:\Temp\Extracted\ C:\Temp\Unit.nor".
+                ' The spaces around the folder separate it from the other arguments, and the quotes
+                ' keep a backup name with spaces whole. For example, for My Unit.nor the arguments
+                ' become: -U  C:\Temp\Extracted\ "C:\Temp\My Unit.nor".
                 DirToPath = " " & Path.Combine(My.Settings.TempFolder, "Extracted") & Path.DirectorySeparatorChar & " "
 
                 startInfo = New ProcessStartInfo()
@@ -60,15 +61,14 @@ Partial Public Class Form1
                 startInfo.FileName = "BlueDatGenerator.exe"
 
                 ' The -U switch unpacks the copied file into the Extracted folder.
-                startInfo.Arguments = " -U " & DirToPath & FileFromPath
+                startInfo.Arguments = " -U " & DirToPath & """" & FileFromPath & """"
 
                 startInfo.WindowStyle = ProcessWindowStyle.Hidden
 
                 MyProcess.StartInfo = startInfo
                 MyProcess.Start()
-                ' Process.Start returns as soon as the utility launches. The two-second pause and
-                ' the modal message box are the only waits before the extracted files are read.
-                System.Threading.Thread.Sleep(2000)
+                ' The extracted files are read only once the utility has finished.
+                MyProcess.WaitForExit()
                 MsgBox("'" & NORFileName & "' was successfully unpacked.")
                 ' Close releases this Process component's resources. It does not end the utility.
                 MyProcess.Close()
@@ -88,6 +88,8 @@ Partial Public Class Form1
                     fso.CopyFile(Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog1.csv"), Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog.csv"))
                 End If
 
+                ' A log that can't be read leaves the version unknown, not that of an earlier load.
+                VersionInteger = 0
                 Try
                     ' The first four lines are read in a fixed order: NXP app, NXP bootloader, ST
                     ' app and ST bootloader versions. If a line is missing, ReadLine returns
@@ -116,12 +118,11 @@ Partial Public Class Form1
                     Label191.Text = BootloaderVersion
                     l_stmv.Text = STMicroAppVersion
                     Label186.Text = STBootloaderVersion
-                    ' GetChar is 1-based, so only the first digit of the dotted version is used.
-                    ' For example, "8.3.0" becomes "830", giving 8, and that single digit is
-                    ' compared against 9. An empty first line makes GetChar throw. The Catch then
-                    ' leaves VersionInteger at whatever value it held, and the check before the
+                    ' The major version, before the first dot, is compared against 9. For example,
+                    ' "8.3.0" gives 8 and "10.0.1" gives 10. An empty first line makes Parse throw.
+                    ' The Catch then leaves VersionInteger at 0, and the check before the
                     ' version-gated elements uses that value.
-                    VersionInteger = Integer.Parse(GetChar(ShortVer, 1))
+                    VersionInteger = Integer.Parse(Split(SoftwareVersion, ".")(0))
 
                     ' Both branches set every gated control explicitly, because an earlier load
                     ' may have left them in the other state. The two lists must name the same
@@ -224,137 +225,134 @@ Partial Public Class Form1
                                     vbCrLf & ex.Message, "File read error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
-
-                Dim Value As String
-                Dim XmlReader As XmlTextReader
-                ' With XmlResolver set to Nothing, the reader does not fetch external DTDs or
-                ' entities named in the file. A missing ConfigFile.xml throws on the first Read,
-                ' outside the Try.
-                XmlReader = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
-                Value = ""
-
-                ' The XML is flattened into text: each element becomes "<name>", each text node
-                ' becomes a tab plus the value, and each end tag becomes "</name>" plus CrLf. For
-                ' example, <a>1</a> becomes "<a>" & vbTab & "1</a>" & vbCrLf. Attributes and
-                ' whitespace nodes are dropped, and the offsets below depend on exactly this
-                ' format.
-                While XmlReader.Read()
-                    Select Case XmlReader.NodeType
-                        Case XmlNodeType.Element
-                            Value = Value & "<" & XmlReader.Name & ">"
-                        Case XmlNodeType.Text
-                            Value = Value & vbTab & XmlReader.Value
-                        Case XmlNodeType.EndElement
-                            Value = Value & "</" & XmlReader.Name & ">" & vbCrLf
-                    End Select
-
-                End While
-
-                XmlReader.Close()
-
-                ' The offsets assume the flattened layout built above.
-                ' "conf_Commissioned_bTriggerUsed" is 30 characters, so +30 is ">", +31 is the tab
-                ' and +32 is the first character of the value. The next three channels follow at
-                ' steps of 92 characters. Only one character is taken, so only single-digit values
-                ' come out whole. If the name is absent, IndexOf gives -1 and the offsets read
-                ' from near the start of the text instead.
-                Dim eyeukeye As Integer = Value.IndexOf("conf_Commissioned_bTriggerUsed")
-                l_t1u.Text = Value.Substring(eyeukeye + 32, 1)
-                l_t2u.Text = Value.Substring(eyeukeye + 124, 1)
-                l_t3u.Text = Value.Substring(eyeukeye + 216, 1)
-                l_t4u.Text = Value.Substring(eyeukeye + 308, 1)
-
-                ' "conf_Detectable_bTrigger" is 24 characters, so the value sits at +26. The later
-                ' channels follow at steps of 80 characters.
-                Dim eyedkeyed As Integer = Value.IndexOf("conf_Detectable_bTrigger")
-                l_t1d.Text = Value.Substring(eyedkeyed + 26, 1)
-                l_t2d.Text = Value.Substring(eyedkeyed + 106, 1)
-                l_t3d.Text = Value.Substring(eyedkeyed + 186, 1)
-                l_t4d.Text = Value.Substring(eyedkeyed + 266, 1)
-
-                ' "conf_Commissioned_bGunUsed" is 26 characters, so the value sits at +28. The
-                ' later channels follow at steps of 84 characters.
-                Dim eyeakeya As Integer = Value.IndexOf("conf_Commissioned_bGunUsed")
-                l_a1u.Text = Value.Substring(eyeakeya + 28, 1)
-                l_a2u.Text = Value.Substring(eyeakeya + 112, 1)
-                l_a3u.Text = Value.Substring(eyeakeya + 196, 1)
-                l_a4u.Text = Value.Substring(eyeakeya + 280, 1)
-
-                Dim strIndx1 As Integer = Value.IndexOf("conf_GunXtype")
-                ' The 34 characters cover "conf_GunXtype>", the tab, the value and what follows.
-                ' Replace removes every "conf_GunXtype>", including the one inside the closing
-                ' tag, and then the "</". For example, a 3-character value gives exactly
-                ' "conf_GunXtype>\tABC</conf_GunXtype>", which becomes "\tABC". Values of 1 or 2
-                ' characters pick up the trailing CR/LF, which the trims below remove. Longer
-                ' values are cut short.
-                GunValue1 = Value.Substring(strIndx1, 34)
-                GunValue1 = GunValue1.Replace("conf_GunXtype>", "")
-                GunValue1 = GunValue1.Replace("</", "")
-                ' The text is cut to start just after the first match, so the next IndexOf finds
-                ' the second occurrence. Substring throws if fewer than 2200 characters remain,
-                ' and this part is not inside the Try.
-                Value = Value.Substring(strIndx1 + 34, 2200)
-
-                Dim strIndx2 As Integer = Value.IndexOf("conf_GunXtype")
-                GunValue2 = Value.Substring(strIndx2, 34)
-                GunValue2 = GunValue2.Replace("conf_GunXtype>", "")
-                GunValue2 = GunValue2.Replace("</", "")
-                ' The remaining text minus the 34 skipped characters minus one more is kept. For
-                ' example, with a length of 2200 and a match at 100, it keeps 2065 characters
-                ' starting at 134.
-                Dim strLength2 As Integer = Value.Length - strIndx2 - 35
-                Value = Value.Substring(strIndx2 + 34, strLength2)
-
-                Dim strIndx3 As Integer = Value.IndexOf("conf_GunXtype")
-                GunValue3 = Value.Substring(strIndx3, 34)
-                GunValue3 = GunValue3.Replace("conf_GunXtype>", "")
-                GunValue3 = GunValue3.Replace("</", "")
-                Dim strLength3 As Integer = Value.Length - strIndx3 - 35
-                Value = Value.Substring(strIndx3 + 34, strLength3)
-
-                Dim strIndx4 As Integer = Value.IndexOf("conf_GunXtype")
-                GunValue4 = Value.Substring(strIndx4, 34)
-                GunValue4 = GunValue4.Replace("conf_GunXtype>", "")
-                GunValue4 = GunValue4.Replace("</", "")
-
-                GunValue1 = GunValue1.Trim(New Char() {" "c})
-                GunValue2 = GunValue2.Trim(New Char() {" "c})
-                GunValue3 = GunValue3.Trim(New Char() {" "c})
-                GunValue4 = GunValue4.Trim(New Char() {" "c})
-
-                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Tab, Char)})
-                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Tab, Char)})
-                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Tab, Char)})
-                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Tab, Char)})
-
-                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Cr, Char)})
-                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Cr, Char)})
-                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Cr, Char)})
-                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Cr, Char)})
-
-                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.NewLine, Char)})
-                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.NewLine, Char)})
-                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.NewLine, Char)})
-                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.NewLine, Char)})
-
-                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Lf, Char)})
-                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Lf, Char)})
-                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Lf, Char)})
-                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Lf, Char)})
-
-                ' Converting a String to Char keeps only its first character, so NewLine and CrLf
-                ' both trim a CR. Each pass strips one character, so the order matters. For
-                ' example, "\t1\r\n" becomes "1\r\n" after the tab pass, "1\r" after the Lf pass,
-                ' and "1" only after this last pass.
-                GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.CrLf, Char)})
-                GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.CrLf, Char)})
-                GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.CrLf, Char)})
-                GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.CrLf, Char)})
-
-                ' This second pass reads named settings straight from the elements instead of from
-                ' the flattened text.
+                ' Both passes below read ConfigFile.xml, so both need it to have been extracted.
                 If System.IO.File.Exists(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) Then
+                    Dim Value As String
+                    Dim XmlReader As XmlTextReader
+                    ' With XmlResolver set to Nothing, the reader does not fetch external DTDs or
+                    ' entities named in the file.
+                    XmlReader = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
+                    Value = ""
 
+                    ' The XML is flattened into text: each element becomes "<name>", each text node
+                    ' becomes a tab plus the value, and each end tag becomes "</name>" plus CrLf. For
+                    ' example, <a>1</a> becomes "<a>" & vbTab & "1</a>" & vbCrLf. Attributes and
+                    ' whitespace nodes are dropped, and the offsets below depend on exactly this
+                    ' format.
+                    While XmlReader.Read()
+                        Select Case XmlReader.NodeType
+                            Case XmlNodeType.Element
+                                Value = Value & "<" & XmlReader.Name & ">"
+                            Case XmlNodeType.Text
+                                Value = Value & vbTab & XmlReader.Value
+                            Case XmlNodeType.EndElement
+                                Value = Value & "</" & XmlReader.Name & ">" & vbCrLf
+                        End Select
+
+                    End While
+
+                    XmlReader.Close()
+
+                    ' The offsets assume the flattened layout built above.
+                    ' "conf_Commissioned_bTriggerUsed" is 30 characters, so +30 is ">", +31 is the tab
+                    ' and +32 is the first character of the value. The next three channels follow at
+                    ' steps of 92 characters. Only one character is taken, so only single-digit values
+                    ' come out whole. If the name is absent, IndexOf gives -1 and the offsets read
+                    ' from near the start of the text instead.
+                    Dim eyeukeye As Integer = Value.IndexOf("conf_Commissioned_bTriggerUsed")
+                    l_t1u.Text = Value.Substring(eyeukeye + 32, 1)
+                    l_t2u.Text = Value.Substring(eyeukeye + 124, 1)
+                    l_t3u.Text = Value.Substring(eyeukeye + 216, 1)
+                    l_t4u.Text = Value.Substring(eyeukeye + 308, 1)
+
+                    ' "conf_Detectable_bTrigger" is 24 characters, so the value sits at +26. The later
+                    ' channels follow at steps of 80 characters.
+                    Dim eyedkeyed As Integer = Value.IndexOf("conf_Detectable_bTrigger")
+                    l_t1d.Text = Value.Substring(eyedkeyed + 26, 1)
+                    l_t2d.Text = Value.Substring(eyedkeyed + 106, 1)
+                    l_t3d.Text = Value.Substring(eyedkeyed + 186, 1)
+                    l_t4d.Text = Value.Substring(eyedkeyed + 266, 1)
+
+                    ' "conf_Commissioned_bGunUsed" is 26 characters, so the value sits at +28. The
+                    ' later channels follow at steps of 84 characters.
+                    Dim eyeakeya As Integer = Value.IndexOf("conf_Commissioned_bGunUsed")
+                    l_a1u.Text = Value.Substring(eyeakeya + 28, 1)
+                    l_a2u.Text = Value.Substring(eyeakeya + 112, 1)
+                    l_a3u.Text = Value.Substring(eyeakeya + 196, 1)
+                    l_a4u.Text = Value.Substring(eyeakeya + 280, 1)
+
+                    Dim strIndx1 As Integer = Value.IndexOf("conf_GunXtype")
+                    ' The 34 characters cover "conf_GunXtype>", the tab, the value and what follows.
+                    ' Replace removes every "conf_GunXtype>", including the one inside the closing
+                    ' tag, and then the "</". For example, a 3-character value gives exactly
+                    ' "conf_GunXtype>\tABC</conf_GunXtype>", which becomes "\tABC". Values of 1 or 2
+                    ' characters pick up the trailing CR/LF, which the trims below remove. Longer
+                    ' values are cut short.
+                    GunValue1 = Value.Substring(strIndx1, 34)
+                    GunValue1 = GunValue1.Replace("conf_GunXtype>", "")
+                    GunValue1 = GunValue1.Replace("</", "")
+                    ' The text is cut to start just after the first match, so the next IndexOf finds
+                    ' the second occurrence. At most 2200 characters are kept.
+                    Value = Value.Substring(strIndx1 + 34, Math.Min(2200, Value.Length - strIndx1 - 34))
+
+                    Dim strIndx2 As Integer = Value.IndexOf("conf_GunXtype")
+                    GunValue2 = Value.Substring(strIndx2, 34)
+                    GunValue2 = GunValue2.Replace("conf_GunXtype>", "")
+                    GunValue2 = GunValue2.Replace("</", "")
+                    ' The remaining text minus the 34 skipped characters minus one more is kept. For
+                    ' example, with a length of 2200 and a match at 100, it keeps 2065 characters
+                    ' starting at 134.
+                    Dim strLength2 As Integer = Value.Length - strIndx2 - 35
+                    Value = Value.Substring(strIndx2 + 34, strLength2)
+
+                    Dim strIndx3 As Integer = Value.IndexOf("conf_GunXtype")
+                    GunValue3 = Value.Substring(strIndx3, 34)
+                    GunValue3 = GunValue3.Replace("conf_GunXtype>", "")
+                    GunValue3 = GunValue3.Replace("</", "")
+                    Dim strLength3 As Integer = Value.Length - strIndx3 - 35
+                    Value = Value.Substring(strIndx3 + 34, strLength3)
+
+                    Dim strIndx4 As Integer = Value.IndexOf("conf_GunXtype")
+                    GunValue4 = Value.Substring(strIndx4, 34)
+                    GunValue4 = GunValue4.Replace("conf_GunXtype>", "")
+                    GunValue4 = GunValue4.Replace("</", "")
+
+                    GunValue1 = GunValue1.Trim(New Char() {" "c})
+                    GunValue2 = GunValue2.Trim(New Char() {" "c})
+                    GunValue3 = GunValue3.Trim(New Char() {" "c})
+                    GunValue4 = GunValue4.Trim(New Char() {" "c})
+
+                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Tab, Char)})
+                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Tab, Char)})
+                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Tab, Char)})
+                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Tab, Char)})
+
+                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Cr, Char)})
+
+                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.NewLine, Char)})
+                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.NewLine, Char)})
+                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.NewLine, Char)})
+                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.NewLine, Char)})
+
+                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Lf, Char)})
+                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Lf, Char)})
+                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Lf, Char)})
+                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Lf, Char)})
+
+                    ' Converting a String to Char keeps only its first character, so NewLine and CrLf
+                    ' both trim a CR. Each pass strips one character, so the order matters. For
+                    ' example, "\t1\r\n" becomes "1\r\n" after the tab pass, "1\r" after the Lf pass,
+                    ' and "1" only after this last pass.
+                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.CrLf, Char)})
+                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.CrLf, Char)})
+                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.CrLf, Char)})
+                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.CrLf, Char)})
+
+                    ' This second pass reads named settings straight from the elements instead of
+                    ' from the flattened text.
                     Dim xmlreader2 As XmlReader
                     xmlreader2 = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
 
@@ -769,17 +767,18 @@ Partial Public Class Form1
                     TextBox6.Text = Int(SWTSint_3 / 4).ToString
                     TextBox7.Text = Int(SWTSint_4 / 4).ToString
 
-                    ' The default and new values start equal to what was loaded. Together with the
-                    ' cleared changed-flags, nothing on the form reads as edited after a load.
+                    ' The default and new values start equal to what was loaded, the default in
+                    ' the shown units and the new value as stored, four times larger. Together with
+                    ' the cleared changed-flags, nothing on the form reads as edited after a load.
                     defaultSWTS_1 = Int(SWTSint_1 / 4)
                     defaultSWTS_2 = Int(SWTSint_2 / 4)
                     defaultSWTS_3 = Int(SWTSint_3 / 4)
                     defaultSWTS_4 = Int(SWTSint_4 / 4)
 
-                    newSWTS_1 = Int(SWTSint_1 / 4)
-                    newSWTS_2 = Int(SWTSint_2 / 4)
-                    newSWTS_3 = Int(SWTSint_3 / 4)
-                    newSWTS_4 = Int(SWTSint_4 / 4)
+                    newSWTS_1 = SWTSint_1
+                    newSWTS_2 = SWTSint_2
+                    newSWTS_3 = SWTSint_3
+                    newSWTS_4 = SWTSint_4
 
                     SWTS_1changed = False
                     SWTS_2changed = False

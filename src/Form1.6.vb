@@ -133,8 +133,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.LostFocus
         If TextBox3.Text = "" Then TextBox3.Text = 30
-        ' Convert.ToInt16 takes whole numbers in the Int16 range only.
-        Dim PLSTval As Integer = Convert.ToInt16(TextBox3.Text)
+        ' Forcing -1 on a parse failure sends letters and decimals to the reset branch.
+        Dim PLSTval As Integer
+        If Not Integer.TryParse(TextBox3.Text, PLSTval) Then PLSTval = -1
         ' 10 and 180 are both accepted. This handler never clears PLSTchanged, so going back to
         ' defaultPLST leaves it True.
         If (PLSTval >= 10 And PLSTval <= 180) Then
@@ -151,12 +152,14 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Also runs on LostFocus; an empty box becomes 1. Double.Parse reads the text with the current
-    ''' culture's decimal separator, and 0 and 2 are both accepted.
+    ''' Also runs on LostFocus; an empty box becomes 1. Double.TryParse reads the text with the
+    ''' current culture's decimal separator, and 0 and 2 are both accepted. Text that is not a
+    ''' number is reset like an out-of-range value.
     ''' </summary>
     Private Sub TextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.LostFocus
         If TextBox4.Text = "" Then TextBox4.Text = 1
-        Dim TFval As Double = Double.Parse(TextBox4.Text)
+        Dim TFval As Double
+        If Not Double.TryParse(TextBox4.Text, TFval) Then TFval = -1
         If (TFval >= 0 And TFval <= 2) Then
             newTF = TFval
             If defaultTF <> newTF Then
@@ -236,14 +239,16 @@ Partial Public Class Form1
         Label22.Refresh()
     End Sub
     ''' <summary>
-    ''' No Handles clause; runs only if attached with AddHandler. An empty box becomes 500.
+    ''' No Handles clause; runs only if attached with AddHandler. An empty box becomes 500, and text
+    ''' that is not a number is reset like an out-of-range value.
     ''' </summary>
     Private Sub TextBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If TextBox2.Text = "" Then
             TextBox2.Text = 500
             TextBox2.Refresh()
         End If
-        Dim SWTS_1val As Double = Double.Parse(TextBox2.Text)
+        Dim SWTS_1val As Double
+        If Not Double.TryParse(TextBox2.Text, SWTS_1val) Then SWTS_1val = -1
         If (SWTS_1val >= 0 And SWTS_1val <= 10000) Then
             ' Stored at four times the typed size and rounded to Integer: 500 gives 2000, and 12.3
             ' gives 49.2, stored as 49. The top value 10000 gives 40000, well within Integer.
@@ -254,7 +259,7 @@ Partial Public Class Form1
             End If
         Else
             MsgBox("Square wave size must be between 1 and 10000 mm" & "This value will now be reset to the deafult setting.")
-            newSWTS_1 = 500
+            newSWTS_1 = 2000
             TextBox2.Text = 500
             TextBox2.Refresh()
         End If
@@ -267,7 +272,8 @@ Partial Public Class Form1
             TextBox5.Text = 500
             TextBox5.Refresh()
         End If
-        Dim SWTS_2val As Double = Double.Parse(TextBox5.Text)
+        Dim SWTS_2val As Double
+        If Not Double.TryParse(TextBox5.Text, SWTS_2val) Then SWTS_2val = -1
         If (SWTS_2val >= 0 And SWTS_2val <= 10000) Then
             newSWTS_2 = SWTS_2val * 4
             If defaultSWTS_2 * 4 <> newSWTS_2 Then
@@ -275,7 +281,7 @@ Partial Public Class Form1
             End If
         Else
             MsgBox("Square wave size must be between 1 and 10000 mm" & "This value will now be reset to the deafult setting.")
-            newSWTS_2 = 500
+            newSWTS_2 = 2000
             TextBox5.Text = 500
             TextBox5.Refresh()
         End If
@@ -288,7 +294,8 @@ Partial Public Class Form1
             TextBox6.Text = 500
             TextBox6.Refresh()
         End If
-        Dim SWTS_3val As Double = Double.Parse(TextBox6.Text)
+        Dim SWTS_3val As Double
+        If Not Double.TryParse(TextBox6.Text, SWTS_3val) Then SWTS_3val = -1
         If (SWTS_3val >= 0 And SWTS_3val <= 10000) Then
             newSWTS_3 = SWTS_3val * 4
             If defaultSWTS_3 * 4 <> newSWTS_3 Then
@@ -296,7 +303,7 @@ Partial Public Class Form1
             End If
         Else
             MsgBox("Square wave size must be between 1 and 10000 mm" & "This value will now be reset to the deafult setting.")
-            newSWTS_3 = 500
+            newSWTS_3 = 2000
             TextBox6.Text = 500
             TextBox6.Refresh()
         End If
@@ -309,7 +316,8 @@ Partial Public Class Form1
             TextBox7.Text = 500
             TextBox7.Refresh()
         End If
-        Dim SWTS_4val As Double = Double.Parse(TextBox7.Text)
+        Dim SWTS_4val As Double
+        If Not Double.TryParse(TextBox7.Text, SWTS_4val) Then SWTS_4val = -1
         If (SWTS_4val >= 0 And SWTS_4val <= 10000) Then
             newSWTS_4 = SWTS_4val * 4
             If defaultSWTS_4 * 4 <> newSWTS_4 Then
@@ -317,7 +325,7 @@ Partial Public Class Form1
             End If
         Else
             MsgBox("Square wave size must be between 1 and 10000 mm" & "This value will now be reset to the deafult setting.")
-            newSWTS_4 = 500
+            newSWTS_4 = 2000
             TextBox7.Text = 500
             TextBox7.Refresh()
         End If

@@ -20,6 +20,31 @@ Public Class PatchTests
     End Sub
 
     <Fact>
+    Public Sub ASlowPackIsWaitedFor()
+        Session.Run(Sub(s, f)
+                        s.Open(s.Backup("v9"))
+                        s.Generator("sleep 3", "exec $real ""$@""")
+                        s.Type(f.TextBox1, "75")
+                        Assert.Equal(Opener & "<PurgePressurePercent>75</PurgePressurePercent></Packet>", s.CreatePatch())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFailedPackIsReported()
+        Session.Run(Sub(s, f)
+                        s.Open(s.Backup("v9"))
+                        s.Generator("exit 1")
+                        s.Type(f.TextBox1, "75")
+                        f.SaveToolStripMenuItem.PerformClick()
+                        Dim saving = CType(GetType(Prism.Form1).GetField("T1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Threading.Thread)
+                        s.WaitFor(Function() Not saving.IsAlive)
+                        Assert.Matches("Spectra30_1_.*\.PAT could not be created\.$", s.Messages.Last())
+                        Assert.Empty(Directory.GetFiles(s.Folder, "*.PAT"))
+                        Assert.Empty(File.ReadAllLines(s.PatchLog))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SettingsAreWrittenWithTheirEncodings()
         Session.Run(Sub(s, f)
                         s.Open(s.Backup("v9"))
@@ -68,8 +93,13 @@ Public Class PatchTests
                         Assert.Equal({"30", "30"}, {f.TextBox3.Text, CStr(f.newPLST)})
                         s.Type(f.TextBox4, "2.5")
                         Assert.Equal({"1", "1"}, {f.TextBox4.Text, CStr(f.newTF)})
+                        s.Type(f.TextBox3, "4.5")
+                        s.Type(f.TextBox4, "O.5")
+                        Assert.Equal({"30", "1"}, {f.TextBox3.Text, f.TextBox4.Text})
                         Assert.Equal({"Purge pressure percentage must be between 0 and 100.This value will now be reset to the deafult setting.",
                                       "Purge pressure percentage must be between 0 and 100.This value will now be reset to the deafult setting.",
+                                      "Product length scale timeout must be between 10 and 180.This value will now be reset to the deafult setting.",
+                                      "Trigger filter must be between 0 and 2.This value will now be reset to the deafult setting.",
                                       "Product length scale timeout must be between 10 and 180.This value will now be reset to the deafult setting.",
                                       "Trigger filter must be between 0 and 2.This value will now be reset to the deafult setting."}, s.Messages)
                         s.Type(f.TextBox3, "")
@@ -102,12 +132,16 @@ Public Class PatchTests
                         f.CheckBox10.Checked = True
                         s.Type(f.TextBox2, "300")
                         f.CheckBox16.Checked = False
+                        f.CheckBox17.Checked = True
                         s.Messages.Clear()
                         s.Type(f.TextBox5, "10001")
-                        Assert.Equal("500", f.TextBox5.Text)
-                        Assert.Equal({"Square wave size must be between 1 and 10000 mmThis value will now be reset to the deafult setting."}, s.Messages)
+                        s.Type(f.TextBox6, "1O")
+                        Assert.Equal({"500", "500"}, {f.TextBox5.Text, f.TextBox6.Text})
+                        Assert.Equal({2000, 2000}, {f.newSWTS_2, f.newSWTS_3})
+                        Assert.Equal(Enumerable.Repeat("Square wave size must be between 1 and 10000 mmThis value will now be reset to the deafult setting.", 2), s.Messages)
                         Assert.Equal(Opener & "<Channel>0</Channel><r_SquareWaveTrigger>1</r_SquareWaveTrigger><r_SquareWaveTriggerSize>1200</r_SquareWaveTriggerSize>" &
-                                     "<Channel>2</Channel><r_SquareWaveTrigger>0</r_SquareWaveTrigger></Packet>", s.CreatePatch())
+                                     "<Channel>2</Channel><r_SquareWaveTrigger>0</r_SquareWaveTrigger>" &
+                                     "<Channel>3</Channel><r_SquareWaveTrigger>1</r_SquareWaveTrigger><r_SquareWaveTriggerSize>2000</r_SquareWaveTriggerSize></Packet>", s.CreatePatch())
                     End Sub)
     End Sub
 

@@ -88,18 +88,35 @@ Friend Class Session
     End Sub
 
     ''' <summary>
-    ''' Makes a backup from the sample files of the given version, beside the test's folders.
+    ''' Makes a backup from the sample files of the given version, beside the test's folders;
+    ''' config, when given, rewrites ConfigFile.xml, and Nothing from it leaves the file out.
     ''' </summary>
-    Public Function Backup(version As String) As String
+    Public Function Backup(version As String, Optional config As Func(Of String, String) = Nothing) As String
         Dim data = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
         Dim nor = Path.Combine(Folder, "Unit.nor")
         Using archive = ZipFile.Open(nor, ZipArchiveMode.Create)
             For Each f In Directory.GetFiles(data).Concat(Directory.GetFiles(Path.Combine(data, version)))
-                archive.CreateEntryFromFile(f, Path.GetFileName(f))
+                Dim text = File.ReadAllText(f)
+                If config IsNot Nothing AndAlso Path.GetFileName(f) = "ConfigFile.xml" Then text = config(text)
+                If text Is Nothing Then Continue For
+                Using writer As New StreamWriter(archive.CreateEntry(Path.GetFileName(f)).Open())
+                    writer.Write(text)
+                End Using
             Next
         End Using
         Return nor
     End Function
+
+    ''' <summary>
+    ''' Puts a shell script with the given lines in place of BlueDatGenerator.exe; $real in them
+    ''' runs the stand-in itself.
+    ''' </summary>
+    Public Sub Generator(ParamArray lines As String())
+        Dim script = Path.Combine(Temp, "BlueDatGenerator.exe")
+        Dim real = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlueDatGenerator.exe")
+        File.WriteAllText(script, String.Join(vbLf, {"#!/bin/sh", "real=""mono " & real & """"}.Concat(lines)) & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+    End Sub
 
     ''' <summary>
     ''' File > Open .NOR file with the given file chosen in the dialog.
