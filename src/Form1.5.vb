@@ -97,10 +97,6 @@ Partial Public Class Form1
                     Using sr As New System.IO.StreamReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ControllerLog.csv"))
                         SoftwareVersion = sr.ReadLine
                         SoftwareVersion = SoftwareVersion.Replace("NXP App Version: ", "")
-                        ShortVer = SoftwareVersion
-                        ' For example, "9.1.2" becomes "912".
-                        ShortVer = ShortVer.Replace(".", "")
-                        ShortVer = ShortVer.Replace(" ", "")
                         BootloaderVersion = sr.ReadLine
                         BootloaderVersion = BootloaderVersion.Replace("NXP Bootloader Version: ", "")
 

@@ -31,7 +31,6 @@ Partial Public Class Form1
     Private GunValue4 As String = ""
 
     Private SoftwareVersion As String = ""
-    Private ShortVer As String = ""
     Private BootloaderVersion As String = ""
     Private STMicroAppVersion As String = ""
     Private STBootloaderVersion As String = ""
