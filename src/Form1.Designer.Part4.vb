@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports SOLROTIA.D2xxManagedWrapper
 Imports System.Runtime.InteropServices
 Imports System.Math
 

@@ -1,7 +1,5 @@
-Imports CirrusHexFiles
 Imports System.ComponentModel
 Imports System.IO.Ports
-Imports FTDI
 Imports System.Linq
 Imports System.Math
 
