@@ -224,10 +224,10 @@ Partial Public Class Form1
                 ' Both passes below read ConfigFile.xml, so both need it to have been extracted.
                 If System.IO.File.Exists(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) Then
                     Dim Value As String
-                    Dim XmlReader As XmlTextReader
+                    Dim xmlreader1 As XmlTextReader
                     ' With XmlResolver set to Nothing, the reader does not fetch external DTDs or
                     ' entities named in the file.
-                    XmlReader = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
+                    xmlreader1 = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "ConfigFile.xml")) With {.XmlResolver = Nothing}
                     Value = ""
 
                     ' The XML is flattened into text: each element becomes "<name>", each text node
@@ -235,19 +235,19 @@ Partial Public Class Form1
                     ' example, <a>1</a> becomes "<a>" & vbTab & "1</a>" & vbCrLf. Attributes and
                     ' whitespace nodes are dropped, and the offsets below depend on exactly this
                     ' format.
-                    While XmlReader.Read()
-                        Select Case XmlReader.NodeType
+                    While xmlreader1.Read()
+                        Select Case xmlreader1.NodeType
                             Case XmlNodeType.Element
-                                Value = Value & "<" & XmlReader.Name & ">"
+                                Value = Value & "<" & xmlreader1.Name & ">"
                             Case XmlNodeType.Text
-                                Value = Value & vbTab & XmlReader.Value
+                                Value = Value & vbTab & xmlreader1.Value
                             Case XmlNodeType.EndElement
-                                Value = Value & "</" & XmlReader.Name & ">" & vbCrLf
+                                Value = Value & "</" & xmlreader1.Name & ">" & vbCrLf
                         End Select
 
                     End While
 
-                    XmlReader.Close()
+                    xmlreader1.Close()
 
                     ' The offsets assume the flattened layout built above.
                     ' "conf_Commissioned_bTriggerUsed" is 30 characters, so +30 is ">", +31 is the tab
@@ -255,27 +255,27 @@ Partial Public Class Form1
                     ' steps of 92 characters. Only one character is taken, so only single-digit values
                     ' come out whole. If the name is absent, IndexOf gives -1 and the offsets read
                     ' from near the start of the text instead.
-                    Dim eyeukeye As Integer = Value.IndexOf("conf_Commissioned_bTriggerUsed")
-                    l_t1u.Text = Value.Substring(eyeukeye + 32, 1)
-                    l_t2u.Text = Value.Substring(eyeukeye + 124, 1)
-                    l_t3u.Text = Value.Substring(eyeukeye + 216, 1)
-                    l_t4u.Text = Value.Substring(eyeukeye + 308, 1)
+                    Dim triggerUsedIndex As Integer = Value.IndexOf("conf_Commissioned_bTriggerUsed")
+                    l_t1u.Text = Value.Substring(triggerUsedIndex + 32, 1)
+                    l_t2u.Text = Value.Substring(triggerUsedIndex + 124, 1)
+                    l_t3u.Text = Value.Substring(triggerUsedIndex + 216, 1)
+                    l_t4u.Text = Value.Substring(triggerUsedIndex + 308, 1)
 
                     ' "conf_Detectable_bTrigger" is 24 characters, so the value sits at +26. The later
                     ' channels follow at steps of 80 characters.
-                    Dim eyedkeyed As Integer = Value.IndexOf("conf_Detectable_bTrigger")
-                    l_t1d.Text = Value.Substring(eyedkeyed + 26, 1)
-                    l_t2d.Text = Value.Substring(eyedkeyed + 106, 1)
-                    l_t3d.Text = Value.Substring(eyedkeyed + 186, 1)
-                    l_t4d.Text = Value.Substring(eyedkeyed + 266, 1)
+                    Dim triggerDetectableIndex As Integer = Value.IndexOf("conf_Detectable_bTrigger")
+                    l_t1d.Text = Value.Substring(triggerDetectableIndex + 26, 1)
+                    l_t2d.Text = Value.Substring(triggerDetectableIndex + 106, 1)
+                    l_t3d.Text = Value.Substring(triggerDetectableIndex + 186, 1)
+                    l_t4d.Text = Value.Substring(triggerDetectableIndex + 266, 1)
 
                     ' "conf_Commissioned_bGunUsed" is 26 characters, so the value sits at +28. The
                     ' later channels follow at steps of 84 characters.
-                    Dim eyeakeya As Integer = Value.IndexOf("conf_Commissioned_bGunUsed")
-                    l_a1u.Text = Value.Substring(eyeakeya + 28, 1)
-                    l_a2u.Text = Value.Substring(eyeakeya + 112, 1)
-                    l_a3u.Text = Value.Substring(eyeakeya + 196, 1)
-                    l_a4u.Text = Value.Substring(eyeakeya + 280, 1)
+                    Dim gunUsedIndex As Integer = Value.IndexOf("conf_Commissioned_bGunUsed")
+                    l_a1u.Text = Value.Substring(gunUsedIndex + 28, 1)
+                    l_a2u.Text = Value.Substring(gunUsedIndex + 112, 1)
+                    l_a3u.Text = Value.Substring(gunUsedIndex + 196, 1)
+                    l_a4u.Text = Value.Substring(gunUsedIndex + 280, 1)
 
                     Dim strIndx1 As Integer = Value.IndexOf("conf_GunXtype")
                     ' The 34 characters cover "conf_GunXtype>", the tab, the value and what follows.
@@ -535,20 +535,20 @@ Partial Public Class Form1
                                     End If
 
                                     If xmlreader2.Name = "c_GTOMode" Then
-                                        Dim eyeiGTOMode As Integer = CInt(xmlreader2.ReadInnerXml().ToString())
-                                        defaultGTOMode = eyeiGTOMode
+                                        Dim GTOMode As Integer = CInt(xmlreader2.ReadInnerXml().ToString())
+                                        defaultGTOMode = GTOMode
 
                                         ' Values other than 0, 1 or 2 check no button and leave
                                         ' the earlier selection.
-                                        If eyeiGTOMode = 0 Then
+                                        If GTOMode = 0 Then
                                             RadioButton9.Checked = True
                                         End If
 
-                                        If eyeiGTOMode = 1 Then
+                                        If GTOMode = 1 Then
                                             RadioButton10.Checked = True
                                         End If
 
-                                        If eyeiGTOMode = 2 Then
+                                        If GTOMode = 2 Then
                                             RadioButton11.Checked = True
                                         End If
 
@@ -1019,11 +1019,11 @@ Partial Public Class Form1
                 TextBox1.Focus()
 
                 'Delete any left-over files in the c:\temp\extracted folder.
-                Dim s2() As String
+                Dim extractedFiles() As String
                 ' Only files are deleted, not subfolders. GetFiles throws if the Extracted folder
                 ' does not exist.
-                s2 = System.IO.Directory.GetFiles(Path.Combine(My.Settings.TempFolder, "Extracted"))
-                For Each foundFile In s2
+                extractedFiles = System.IO.Directory.GetFiles(Path.Combine(My.Settings.TempFolder, "Extracted"))
+                For Each foundFile In extractedFiles
                     FileIO.FileSystem.DeleteFile(foundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
                         Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 Next
