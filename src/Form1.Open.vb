@@ -17,7 +17,7 @@ Partial Public Class Form1
         With OFD
             .Filter = "Spectra 30 Backup Files (*.nor)|*.nor"
             'Set default directory to the My Documents user folder
-            .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
+            .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             'Ensure that the file selected exists
             .CheckFileExists = True
             .Title = "Select a file to load into the Prism application"
@@ -77,10 +77,6 @@ Partial Public Class Form1
                 ' if reading fails.
                 TabControl1.Enabled = True
                 SaveToolStripMenuItem.Enabled = True
-
-
-                Dim fso2 As Object
-                fso2 = CreateObject("Scripting.FileSystemObject")
 
                 ' The log may be unpacked under either name. Copying it to ControllerLog.csv lets
                 ' the reader below use a single name.
@@ -318,25 +314,25 @@ Partial Public Class Form1
                     GunValue3 = GunValue3.Trim(New Char() {" "c})
                     GunValue4 = GunValue4.Trim(New Char() {" "c})
 
-                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Tab, Char)})
-                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Tab, Char)})
-                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Tab, Char)})
-                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Tab, Char)})
+                    GunValue1 = GunValue1.Trim(New Char() {ControlChars.Tab})
+                    GunValue2 = GunValue2.Trim(New Char() {ControlChars.Tab})
+                    GunValue3 = GunValue3.Trim(New Char() {ControlChars.Tab})
+                    GunValue4 = GunValue4.Trim(New Char() {ControlChars.Tab})
 
-                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Cr, Char)})
-                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Cr, Char)})
-                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Cr, Char)})
-                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Cr, Char)})
+                    GunValue1 = GunValue1.Trim(New Char() {ControlChars.Cr})
+                    GunValue2 = GunValue2.Trim(New Char() {ControlChars.Cr})
+                    GunValue3 = GunValue3.Trim(New Char() {ControlChars.Cr})
+                    GunValue4 = GunValue4.Trim(New Char() {ControlChars.Cr})
 
                     GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.NewLine, Char)})
                     GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.NewLine, Char)})
                     GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.NewLine, Char)})
                     GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.NewLine, Char)})
 
-                    GunValue1 = GunValue1.Trim(New Char() {CType(ControlChars.Lf, Char)})
-                    GunValue2 = GunValue2.Trim(New Char() {CType(ControlChars.Lf, Char)})
-                    GunValue3 = GunValue3.Trim(New Char() {CType(ControlChars.Lf, Char)})
-                    GunValue4 = GunValue4.Trim(New Char() {CType(ControlChars.Lf, Char)})
+                    GunValue1 = GunValue1.Trim(New Char() {ControlChars.Lf})
+                    GunValue2 = GunValue2.Trim(New Char() {ControlChars.Lf})
+                    GunValue3 = GunValue3.Trim(New Char() {ControlChars.Lf})
+                    GunValue4 = GunValue4.Trim(New Char() {ControlChars.Lf})
 
                     ' Converting a String to Char keeps only its first character, so NewLine and CrLf
                     ' both trim a CR. Each pass strips one character, so the order matters. For
@@ -361,105 +357,105 @@ Partial Public Class Form1
                             Case XmlNodeType.Element
 
                                 If xmlreader2.Name = "conf_ActiveJobNumber" Then
-                                    l_ajn.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_ajn.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_Commissioned_EncoderUsed" Then
-                                    l_eu.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_eu.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_Commissioned_EncoderReverseDirection" Then
-                                    l_erd.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_erd.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_ScaleLineSpeed_100th_m_min" Then
-                                    l_sls.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_sls.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_ScaleProdLength_4th_mm" Then
-                                    l_spl.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_spl.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "InvertRunupOutputEnable" Then
-                                    l_iroe.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_iroe.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "SystemUnits" Then
-                                    l_su.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_su.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_FaultMSOutputPolarity" Then
-                                    l_fmsop.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_fmsop.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_AlertOutputPolarity" Then
-                                    l_aop.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_aop.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_ReadyOutputPolarity" Then
-                                    l_rop.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_rop.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_UseMultipleJobs" Then
-                                    l_umj.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_umj.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_ActiveJobNumber" Then
-                                    l_ajn.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_ajn.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "PatternStopSpeed_100th_m_min" Then
-                                    l_pstop.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_pstop.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "MachineStopEnable" Then
-                                    l_mse.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_mse.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "BlockedPhotocellDistance_4th_mm" Then
-                                    l_bpd.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_bpd.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "BlockedPhotocellTime_sec" Then
-                                    l_bpt.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_bpt.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_ControllerBoardVersion" Then
-                                    l_cbv.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_cbv.Text = xmlreader2.ReadInnerXml()
                                 End If
 
 
                                 If xmlreader2.Name = "SystemHasBeenCommissioned" Then
-                                    l_hbcommissioned.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_hbcommissioned.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "PatternStartSpeed_100th_m_min" Then
-                                    l_pstart.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_pstart.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "TriggerQueueMemory" Then
-                                    l_tqm.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_tqm.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "RemoteRecallEnable" Then
-                                    l_rre.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_rre.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "AutoStartEnable" Then
-                                    l_ase.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_ase.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "PurgePressurePercent" Then
                                     ' CInt throws on a non-numeric value, and nothing here catches
                                     ' it.
-                                    newPPP = CInt(xmlreader2.ReadInnerXml().ToString())
+                                    newPPP = CInt(xmlreader2.ReadInnerXml())
                                     defaultPPP = newPPP
                                     TextBox1.Text = newPPP
                                     TextBox1.Refresh()
                                 End If
 
                                 If xmlreader2.Name = "HammerFrequency_10ms" Then
-                                    newHS = CInt(xmlreader2.ReadInnerXml().ToString())
+                                    newHS = CInt(xmlreader2.ReadInnerXml())
                                     defaultHS = newHS
                                     ' Only 1 selects RadioButton2. Any other value selects
                                     ' RadioButton1.
@@ -473,7 +469,7 @@ Partial Public Class Form1
                                 End If
 
                                 If xmlreader2.Name = "GunCompSampleRate_10_msec" Then
-                                    newFES = CInt(xmlreader2.ReadInnerXml().ToString())
+                                    newFES = CInt(xmlreader2.ReadInnerXml())
                                     defaultFES = newFES
                                     ' Only 31 selects RadioButton4. Any other value selects
                                     ' RadioButton3.
@@ -487,7 +483,7 @@ Partial Public Class Form1
                                 End If
 
                                 If xmlreader2.Name = "conf_OutputFunction1" Then
-                                    newOF1 = CInt(xmlreader2.ReadInnerXml().ToString())
+                                    newOF1 = CInt(xmlreader2.ReadInnerXml())
                                     defaultOF1 = newOF1
                                     ' Only 1 selects RadioButton5. Any other value selects
                                     ' RadioButton6.
@@ -501,7 +497,7 @@ Partial Public Class Form1
                                 End If
 
                                 If xmlreader2.Name = "conf_RemoteJobSelectionPolarity" Then
-                                    newRJSP = CInt(xmlreader2.ReadInnerXml().ToString())
+                                    newRJSP = CInt(xmlreader2.ReadInnerXml())
                                     defaultRJSP = newRJSP
                                     ' Only 0 selects RadioButton7. Any other value selects
                                     ' RadioButton8.
@@ -519,7 +515,7 @@ Partial Public Class Form1
                                 If VersionInteger >= 9 Then
 
                                     If xmlreader2.Name = "c_ScalingTimeout" Then
-                                        newPLST = CInt(xmlreader2.ReadInnerXml().ToString())
+                                        newPLST = CInt(xmlreader2.ReadInnerXml())
                                         defaultPLST = newPLST
                                         TextBox3.Text = newPLST
                                         TextBox3.Refresh()
@@ -528,14 +524,14 @@ Partial Public Class Form1
                                     If xmlreader2.Name = "TriggerFilter" Then
                                         ' The stored filter is in hundredths. For example, 250
                                         ' shows as 2.5.
-                                        newTF = CInt(xmlreader2.ReadInnerXml().ToString()) / 100
+                                        newTF = CInt(xmlreader2.ReadInnerXml()) / 100
                                         defaultTF = newTF
                                         TextBox4.Text = newTF
                                         TextBox4.Refresh()
                                     End If
 
                                     If xmlreader2.Name = "c_GTOMode" Then
-                                        Dim GTOMode As Integer = CInt(xmlreader2.ReadInnerXml().ToString())
+                                        Dim GTOMode As Integer = CInt(xmlreader2.ReadInnerXml())
                                         defaultGTOMode = GTOMode
 
                                         ' Values other than 0, 1 or 2 check no button and leave
@@ -555,7 +551,7 @@ Partial Public Class Form1
                                     End If
 
                                     If xmlreader2.Name = "c_RemoteRecallSaveEnable" Then
-                                        newRRRS = CInt(xmlreader2.ReadInnerXml().ToString())
+                                        newRRRS = CInt(xmlreader2.ReadInnerXml())
                                         defaultRRRS = newRRRS
                                         ' Only 0 selects RadioButton12. Any other value selects
                                         ' RadioButton13.
@@ -574,59 +570,57 @@ Partial Public Class Form1
                                 End If
 
                                 If xmlreader2.Name = "EncoderScale_pulses_per_10m" Then
-                                    l_escale.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_escale.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_RemoteUnitEnablePolarity" Then
-                                    l_ruep.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_ruep.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "HasBeenScaled" Then
-                                    l_hbscale.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_hbscale.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "ScaleMethod" Then
-                                    l_sm.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_sm.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_ActiveJobNumber" Then
-                                    l_ajn.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_ajn.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_PN_Panel" Then
-                                    l_panelPN.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_panelPN.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_SN_Panel" Then
-                                    l_panelSN.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_panelSN.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_PN_Board" Then
-                                    l_boardPN.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_boardPN.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_SN_Board" Then
-                                    l_boardSN.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_boardSN.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_PN_Unit" Then
-                                    l_unitPN.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_unitPN.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_SN_Unit" Then
-                                    l_unitSN.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_unitSN.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_USN_Commissioned_Date" Then
-                                    l_commDate.Text = xmlreader2.ReadInnerXml().ToString()
+                                    l_commDate.Text = xmlreader2.ReadInnerXml()
                                 End If
 
                                 If xmlreader2.Name = "conf_FPGAVersion" Then
-                                    Dim tmpSter As String = xmlreader2.ReadInnerXml().ToString()
                                     ' The decimal value is shown in hexadecimal. For example, 255
                                     ' shows as "FF".
-                                    Dim hexstring As String = Hex(CInt(tmpSter))
-                                    l_fpgav.Text = hexstring
+                                    l_fpgav.Text = Hex(CInt(xmlreader2.ReadInnerXml()))
                                 End If
 
                         End Select
@@ -651,17 +645,14 @@ Partial Public Class Form1
 
                     Dim xmlreader3 As XmlTextReader
                     xmlreader3 = New XmlTextReader(Path.Combine(My.Settings.TempFolder, "Extracted", "JobFile253.xml")) With {.XmlResolver = Nothing}
-                    Dim strXML2 As String = ""
 
-                    ' The job file is scanned in the same flattened form. Values are taken in a
+                    ' The job file is scanned element by element. Values are taken in a
                     ' fixed order: odd ticks take an r_SquareWaveTrigger text, and even ticks take
                     ' an r_SquareWaveTriggerSize text. Four such pairs fill channels 1 to 4. A
                     ' flag stays set until a value is taken at a matching tick.
                     While xmlreader3.Read()
                         Select Case xmlreader3.NodeType
                             Case XmlNodeType.Element
-                                strXML2 = strXML2 & "<" & xmlreader3.Name & ">"
-
                                 If xmlreader3.Name = "r_SquareWaveTrigger" Then
                                     SWT_node1Found = True
                                 End If
@@ -671,7 +662,6 @@ Partial Public Class Form1
                                 End If
 
                             Case XmlNodeType.Text
-                                strXML2 = strXML2 & vbTab & xmlreader3.Value
                                 If SWT_node1Found And tick = 1 Then
                                     ' Under Option Strict Off, the text converts to Integer here.
                                     ' A non-numeric value throws, and nothing in this method
@@ -725,9 +715,6 @@ Partial Public Class Form1
                                     SWT_node1Found = False
                                     SWT_node2Found = False
                                 End If
-
-                            Case XmlNodeType.EndElement
-                                strXML2 = strXML2 & "</" & xmlreader3.Name & ">" & vbCrLf
 
                         End Select
 

@@ -30,7 +30,6 @@ Partial Public Class Form1
         Dim p As Process
         Dim SWTline1, SWTline2, SWTline3, SWTline4 As String
         Dim CLineeff As String
-        Dim temp As Double
         ' This opener always holds the empty DisableAck and SetData elements. The fragments follow
         ' as siblings after it, not inside SetData. With no flag set, the packet is just this
         ' opener plus the closing tag.
@@ -69,8 +68,7 @@ Partial Public Class Form1
         If Me.TFchanged Then
             ' Int rounds down, so 0.257 gives 25.7 and then 25, and -0.255 gives -26. The Double
             ' prints as "25", with no decimals.
-            temp = (Int(Me.newTF * 100))
-            CLineext = "<TriggerFilter>" & temp.ToString & "</TriggerFilter>"
+            CLineext = "<TriggerFilter>" & Int(Me.newTF * 100).ToString & "</TriggerFilter>"
         Else : CLineext = ""
         End If
         If Me.GTOModechanged Then
@@ -286,7 +284,6 @@ Partial Public Class Form1
         ' name. For example, "DOMAIN\name" becomes "name".
         Dim FolingerP As Integer = WhoIsIt.LastIndexOf("\")
         Dim UserNameOnly = WhoIsIt.Substring(FolingerP + 1)
-        Dim DocumentPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString + "\"
         NowDate = Date.Now
         ' Month, day, hour and minute are padded to two digits, so 3 becomes 03. Hour runs 0 to
         ' 23.
