@@ -131,7 +131,7 @@ Partial Public Class Form1
     ''' Handles LostFocus, not TextChanged, so the value is checked once the user leaves the box. An
     ''' empty box becomes the default 30.
     ''' </summary>
-    Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.LostFocus
+    Private Sub TextBox3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.LostFocus
         If TextBox3.Text = "" Then TextBox3.Text = 30
         ' Forcing -1 on a parse failure sends letters and decimals to the reset branch.
         Dim PLSTval As Integer
@@ -156,7 +156,7 @@ Partial Public Class Form1
     ''' current culture's decimal separator, and 0 and 2 are both accepted. Text that is not a
     ''' number is reset like an out-of-range value.
     ''' </summary>
-    Private Sub TextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.LostFocus
+    Private Sub TextBox4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.LostFocus
         If TextBox4.Text = "" Then TextBox4.Text = 1
         Dim TFval As Double
         If Not Double.TryParse(TextBox4.Text, TFval) Then TFval = -1
@@ -242,7 +242,7 @@ Partial Public Class Form1
     ''' No Handles clause; runs only if attached with AddHandler. An empty box becomes 500, and text
     ''' that is not a number is reset like an out-of-range value.
     ''' </summary>
-    Private Sub TextBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         If TextBox2.Text = "" Then
             TextBox2.Text = 500
             TextBox2.Refresh()
@@ -265,9 +265,9 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Same rules as TextBox2_TextChanged, applied to SWTS_2.
+    ''' Same rules as TextBox2_LostFocus, applied to SWTS_2.
     ''' </summary>
-    Private Sub TextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         If TextBox5.Text = "" Then
             TextBox5.Text = 500
             TextBox5.Refresh()
@@ -287,9 +287,9 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Same rules as TextBox2_TextChanged, applied to SWTS_3.
+    ''' Same rules as TextBox2_LostFocus, applied to SWTS_3.
     ''' </summary>
-    Private Sub TextBox6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         If TextBox6.Text = "" Then
             TextBox6.Text = 500
             TextBox6.Refresh()
@@ -309,9 +309,9 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Same rules as TextBox2_TextChanged, applied to SWTS_4.
+    ''' Same rules as TextBox2_LostFocus, applied to SWTS_4.
     ''' </summary>
-    Private Sub TextBox7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         If TextBox7.Text = "" Then
             TextBox7.Text = 500
             TextBox7.Refresh()
@@ -333,19 +333,19 @@ Partial Public Class Form1
     ''' <summary>
     ''' Updates the help text only; like the handlers above, it needs AddHandler to run.
     ''' </summary>
-    Private Sub TextBox2_Texed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Label22.Text = "This setting determines the size of an internal continuous square wave signal to drive an applicator."
         Label22.Refresh()
     End Sub
-    Private Sub TextBox5_Texed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Label22.Text = "This setting determines the size of an internal continuous square wave signal to drive an applicator."
         Label22.Refresh()
     End Sub
-    Private Sub TextBox6_Texed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Label22.Text = "This setting determines the size of an internal continuous square wave signal to drive an applicator."
         Label22.Refresh()
     End Sub
-    Private Sub TextBox7_Texed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox7_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Label22.Text = "This setting determines the size of an internal continuous square wave signal to drive an applicator."
         Label22.Refresh()
     End Sub

@@ -337,11 +337,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this runs on LostFocus, not on every keystroke. Valid input is 0 to 100
+    ''' Runs on LostFocus, not on every keystroke. Valid input is 0 to 100
     ''' inclusive. Empty text becomes "50" before parsing. For example, "75" is accepted, while
     ''' "120" or "abc" shows the message and resets the box to 50.
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
+    Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
         If TextBox1.Text = "" Then TextBox1.Text = "50"
         Dim NTB1 As Integer
         ' Forcing -1 on a parse failure sends non-numeric input to the reset branch.
@@ -366,18 +366,18 @@ Partial Public Class Form1
     ''' Shows the same help text as tab 0 whenever the box gains focus, including when focus arrives
     ''' by tabbing or clicking rather than by tab selection.
     ''' </summary>
-    Private Sub TextBox1_Texed(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
+    Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
         Label22.Text = "Purge pressure percentage may need to be adjusted under certain application conditions. This value can be increased or decreased in 1% steps."
         Label22.Refresh()
     End Sub
-    Private Sub TextBox3_Texed(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.GotFocus
+    Private Sub TextBox3_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.GotFocus
         Label22.Text = "Product length scale timeout may need to be adjusted under certain application conditions. This value can be increased or decreased in 1 second steps."
         Label22.Refresh()
     End Sub
     ''' <summary>
     ''' Help text for TextBox4, shown on focus. Its value is not read in this file.
     ''' </summary>
-    Private Sub TextBox4_Texed(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.GotFocus
+    Private Sub TextBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.GotFocus
         Label22.Text = "Trigger filter may need to be adjusted under certain application conditions. This value can be increased or decreased in 0.01 ms steps."
         Label22.Refresh()
     End Sub

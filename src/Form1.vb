@@ -212,14 +212,14 @@ Partial Public Class Form1
         AddHandler CheckBox15.CheckedChanged, AddressOf CheckBox15_CheckedChanged
         AddHandler CheckBox16.CheckedChanged, AddressOf CheckBox16_CheckedChanged
         AddHandler CheckBox17.CheckedChanged, AddressOf CheckBox17_CheckedChanged
-        AddHandler TextBox2.LostFocus, AddressOf TextBox2_TextChanged
-        AddHandler TextBox2.GotFocus, AddressOf TextBox2_Texed
-        AddHandler TextBox5.LostFocus, AddressOf TextBox5_TextChanged
-        AddHandler TextBox5.GotFocus, AddressOf TextBox5_Texed
-        AddHandler TextBox6.LostFocus, AddressOf TextBox6_TextChanged
-        AddHandler TextBox6.GotFocus, AddressOf TextBox6_Texed
-        AddHandler TextBox7.LostFocus, AddressOf TextBox7_TextChanged
-        AddHandler TextBox7.GotFocus, AddressOf TextBox7_Texed
+        AddHandler TextBox2.LostFocus, AddressOf TextBox2_LostFocus
+        AddHandler TextBox2.GotFocus, AddressOf TextBox2_GotFocus
+        AddHandler TextBox5.LostFocus, AddressOf TextBox5_LostFocus
+        AddHandler TextBox5.GotFocus, AddressOf TextBox5_GotFocus
+        AddHandler TextBox6.LostFocus, AddressOf TextBox6_LostFocus
+        AddHandler TextBox6.GotFocus, AddressOf TextBox6_GotFocus
+        AddHandler TextBox7.LostFocus, AddressOf TextBox7_LostFocus
+        AddHandler TextBox7.GotFocus, AddressOf TextBox7_GotFocus
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
