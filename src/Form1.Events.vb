@@ -60,12 +60,12 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Runs CreateXMLPath on its own thread so the form stays responsive while saving. Each click
+    ''' Runs CreateXMLPatch on its own thread so the form stays responsive while saving. Each click
     ''' starts another thread without waiting for the previous one.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        T1 = New System.Threading.Thread(AddressOf CreateXMLPath)
-        T1.Start()
+        PatchThread = New System.Threading.Thread(AddressOf CreateXMLPatch)
+        PatchThread.Start()
     End Sub
 
     ''' <summary>

@@ -11,15 +11,15 @@ Partial Public Class Form1
     Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
 
-    Dim Trgt As StreamWriter
-    Dim T1 As Thread
+    Dim PatchWriter As StreamWriter
+    Dim PatchThread As Thread
     ''' <summary>
     ''' Writes only the flagged settings into Patch.xml in the TempFolder setting, runs the
     ''' generator on it, copies the dated result to DirName, deletes both temp files and logs the
     ''' creation. The changed flags are read here but never cleared, so calling it again resends
     ''' the same changes.
     ''' </summary>
-    Public Sub CreateXMLPath()
+    Public Sub CreateXMLPatch()
         Dim NowDate As Date
         Dim NameYR, NameMo, NameDay, NameHr, NameMin, BuildName, Arguments, FName, FromFile, ToPath, WhoIsIt, AppendText As String
         Dim CLine, CLinePPP, CLineROS, CLineRJSP As String
@@ -258,12 +258,12 @@ Partial Public Class Form1
 
         ' The generator runs in the TempFolder setting and reads Patch.xml by relative name, so this
         ' path and the working directory must change together. Any earlier Patch.xml is overwritten.
-        Trgt = New StreamWriter(Path.Combine(My.Settings.TempFolder, "Patch.xml"))
+        PatchWriter = New StreamWriter(Path.Combine(My.Settings.TempFolder, "Patch.xml"))
         'Version Integer greater than 3.0.0.6, it is 3.0.0.9
         If VersionInteger >= 9 Then
             ' For version 9 and up, the fragments go out in this fixed order, which differs from
             ' the order they are built in.
-            Trgt.WriteLine(CLine & CLinePPP & CLinehs & CLinefes _
+            PatchWriter.WriteLine(CLine & CLinePPP & CLinehs & CLinefes _
                            & CLineof1 & CLineRJSP & CLineROS & CLineext & CLinegto _
                            & CLinecb1 & CLinecb2 & CLinecb5 & CLinecb6 & CLinecb7 _
                            & CLinecb14 & CLinecb9 & CLinecb13 & CLinecb12 & CLinecb11 _
@@ -273,11 +273,11 @@ Partial Public Class Form1
             ' Below version 9, changes to scaling timeout, trigger filter, GTO mode, remote
             ' recall, square-wave triggers and alert groups CB3, CB8, CB11 to CB14 are not
             ' written.
-            Trgt.WriteLine(CLine & CLinePPP & CLinehs & CLinefes _
+            PatchWriter.WriteLine(CLine & CLinePPP & CLinehs & CLinefes _
                            & CLineof1 & CLineRJSP & CLinecb1 & CLinecb2 & CLinecb5 _
                            & CLinecb6 & CLinecb7 & CLinecb9 & CLineeff)
         End If
-        Trgt.Close()
+        PatchWriter.Close()
         ToPath = DirName
         WhoIsIt = My.User.Name
         ' When the name has no backslash, LastIndexOf returns -1 and Substring(0) keeps the whole
@@ -355,7 +355,7 @@ Partial Public Class Form1
             sw.Close()
 
         End If
-        T1.Abort()
+        PatchThread.Abort()
     End Sub
 
     Private Sub AboutThisAppToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutThisAppToolStripMenuItem.Click

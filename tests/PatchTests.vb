@@ -36,7 +36,7 @@ Public Class PatchTests
                         s.Generator("exit 1")
                         s.Type(f.TextBox1, "75")
                         f.SaveToolStripMenuItem.PerformClick()
-                        Dim saving = CType(GetType(Prism.Form1).GetField("T1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Threading.Thread)
+                        Dim saving = CType(GetType(Prism.Form1).GetField("PatchThread", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Threading.Thread)
                         s.WaitFor(Function() Not saving.IsAlive)
                         Assert.Matches("Spectra30_1_.*\.PAT could not be created\.$", s.Messages.Last())
                         Assert.Empty(Directory.GetFiles(s.Folder, "*.PAT"))
