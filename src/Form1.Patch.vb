@@ -22,14 +22,14 @@ Partial Public Class Form1
     Public Sub CreateXMLPatch()
         Dim NowDate As Date
         Dim NameYR, NameMo, NameDay, NameHr, NameMin, BuildName, Arguments, FName, FromFile, ToPath, WhoIsIt, AppendText As String
-        Dim CLine, CLinePPP, CLineROS, CLineRJSP As String
-        Dim CLineDIS As String = ""
-        Dim CLineext, CLinegto As String
+        Dim CLine, CLinePPP, CLinePLST, CLineRJSP As String
+        Dim CLineRRRS As String = ""
+        Dim CLineTF, CLinegto As String
         Dim CLinehs, CLinefes, CLineof1 As String
         Dim CLinecb1, CLinecb2, CLinecb3, CLinecb5, CLinecb6, CLinecb7, CLinecb8, CLinecb9, CLinecb11, CLinecb12, CLinecb13, CLinecb14 As String
         Dim p As Process
         Dim SWTline1, SWTline2, SWTline3, SWTline4 As String
-        Dim CLineeff As String
+        Dim CLineEnd As String
         ' This opener always holds the empty DisableAck and SetData elements. The fragments follow
         ' as siblings after it, not inside SetData. With no flag set, the packet is just this
         ' opener plus the closing tag.
@@ -61,15 +61,15 @@ Partial Public Class Form1
             CLineRJSP = ""
         End If
         If Me.PLSTchanged Then
-            CLineROS = "<c_ScalingTimeout>" & Me.newPLST.ToString & "</c_ScalingTimeout>"
+            CLinePLST = "<c_ScalingTimeout>" & Me.newPLST.ToString & "</c_ScalingTimeout>"
         Else
-            CLineROS = ""
+            CLinePLST = ""
         End If
         If Me.TFchanged Then
             ' Int rounds down, so 0.257 gives 25.7 and then 25, and -0.255 gives -26. The Double
             ' prints as "25", with no decimals.
-            CLineext = "<TriggerFilter>" & Int(Me.newTF * 100).ToString & "</TriggerFilter>"
-        Else : CLineext = ""
+            CLineTF = "<TriggerFilter>" & Int(Me.newTF * 100).ToString & "</TriggerFilter>"
+        Else : CLineTF = ""
         End If
         If Me.GTOModechanged Then
             CLinegto = "<c_GTOMode>" & Me.newGTOMode.ToString & "</c_GTOMode>"
@@ -206,19 +206,19 @@ Partial Public Class Form1
         Else
             CLinecb8 = ""
         End If
-        CLineeff = "</Packet>"
+        CLineEnd = "</Packet>"
         If Me.RRRSchanged Then
-            ' Disable writes 1 and enable writes 0. If neither button is checked, CLineDIS stays
+            ' Disable writes 1 and enable writes 0. If neither button is checked, CLineRRRS stays
             ' empty from its declaration. If both were checked, enable would win because it is
             ' tested last.
             If Me.RadioButton13.Checked Then 'disable
-                CLineDIS = "<c_RemoteRecallSaveEnable>1</c_RemoteRecallSaveEnable>"
+                CLineRRRS = "<c_RemoteRecallSaveEnable>1</c_RemoteRecallSaveEnable>"
             End If
             If Me.RadioButton12.Checked Then 'enable
-                CLineDIS = "<c_RemoteRecallSaveEnable>0</c_RemoteRecallSaveEnable>"
+                CLineRRRS = "<c_RemoteRecallSaveEnable>0</c_RemoteRecallSaveEnable>"
             End If
         Else
-            CLineDIS = ""
+            CLineRRRS = ""
         End If
 
         ' A channel is sent when either its checkbox or its size changed. The size is written only
@@ -264,26 +264,26 @@ Partial Public Class Form1
             ' For version 9 and up, the fragments go out in this fixed order, which differs from
             ' the order they are built in.
             PatchWriter.WriteLine(CLine & CLinePPP & CLinehs & CLinefes _
-                           & CLineof1 & CLineRJSP & CLineROS & CLineext & CLinegto _
+                           & CLineof1 & CLineRJSP & CLinePLST & CLineTF & CLinegto _
                            & CLinecb1 & CLinecb2 & CLinecb5 & CLinecb6 & CLinecb7 _
                            & CLinecb14 & CLinecb9 & CLinecb13 & CLinecb12 & CLinecb11 _
-                           & CLinecb8 & CLinecb3 & CLineDIS _
-                           & SWTline1 & SWTline2 & SWTline3 & SWTline4 & CLineeff)
+                           & CLinecb8 & CLinecb3 & CLineRRRS _
+                           & SWTline1 & SWTline2 & SWTline3 & SWTline4 & CLineEnd)
         Else
             ' Below version 9, changes to scaling timeout, trigger filter, GTO mode, remote
             ' recall, square-wave triggers and alert groups CB3, CB8, CB11 to CB14 are not
             ' written.
             PatchWriter.WriteLine(CLine & CLinePPP & CLinehs & CLinefes _
                            & CLineof1 & CLineRJSP & CLinecb1 & CLinecb2 & CLinecb5 _
-                           & CLinecb6 & CLinecb7 & CLinecb9 & CLineeff)
+                           & CLinecb6 & CLinecb7 & CLinecb9 & CLineEnd)
         End If
         PatchWriter.Close()
         ToPath = DirName
         WhoIsIt = My.User.Name
         ' When the name has no backslash, LastIndexOf returns -1 and Substring(0) keeps the whole
         ' name. For example, "DOMAIN\name" becomes "name".
-        Dim FolingerP As Integer = WhoIsIt.LastIndexOf("\")
-        Dim UserNameOnly = WhoIsIt.Substring(FolingerP + 1)
+        Dim locUserName As Integer = WhoIsIt.LastIndexOf("\")
+        Dim UserNameOnly = WhoIsIt.Substring(locUserName + 1)
         NowDate = Date.Now
         ' Month, day, hour and minute are padded to two digits, so 3 becomes 03. Hour runs 0 to
         ' 23.

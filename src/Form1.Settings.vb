@@ -343,13 +343,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
         If TextBox1.Text = "" Then TextBox1.Text = "50"
-        Dim NTB1 As Integer
+        Dim PPPval As Integer
         ' Forcing -1 on a parse failure sends non-numeric input to the reset branch.
         ' Integer.TryParse accepts surrounding spaces and a sign, so " 75" is accepted, but "50.5"
         ' fails.
-        If Not Integer.TryParse(TextBox1.Text, NTB1) Then NTB1 = -1
-        If NTB1 >= 0 And NTB1 <= 100 Then
-            newPPP = NTB1
+        If Not Integer.TryParse(TextBox1.Text, PPPval) Then PPPval = -1
+        If PPPval >= 0 And PPPval <= 100 Then
+            newPPP = PPPval
             ' The flag is set only when the value differs from defaultPPP and is never cleared.
             ' Typing the default back after a change leaves PPPchanged True.
             If Not newPPP = defaultPPP Then PPPchanged = True
