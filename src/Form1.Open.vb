@@ -125,8 +125,8 @@ Partial Public Class Form1
                         TextBox3.Enabled = False
                         Label16.Enabled = False
                         TextBox4.Enabled = False
-                        TabControl1.TabPages(3).Enabled = False
-                        TabControl1.TabPages(4).Enabled = False
+                        TabPage6.Enabled = False
+                        TabPage7.Enabled = False
                         Label149.Visible = False
                         CheckBox10.Visible = False
                         CheckBox15.Visible = False
@@ -170,8 +170,8 @@ Partial Public Class Form1
                         TextBox3.Enabled = True
                         Label16.Enabled = True
                         TextBox4.Enabled = True
-                        TabControl1.TabPages(3).Enabled = True
-                        TabControl1.TabPages(4).Enabled = True
+                        TabPage6.Enabled = True
+                        TabPage7.Enabled = True
                         Label149.Visible = True
                         CheckBox10.Visible = True
                         CheckBox15.Visible = True
