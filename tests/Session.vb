@@ -138,10 +138,14 @@ Friend Class Session
 
     ''' <summary>
     ''' File > Create .PAT file; returns the patch inside the .PAT that lands beside the backup
-    ''' once the patch log has a new line.
+    ''' once the patch log has a new line. Earlier patches there are deleted first: a patch is
+    ''' named by the minute, so two of one session may land under two names.
     ''' </summary>
     Public Function CreatePatch() As String
         Dim logged = File.ReadAllLines(PatchLog).Length
+        For Each earlier In Directory.GetFiles(Folder, "Spectra30_1_*.PAT")
+            File.Delete(earlier)
+        Next
         Form.SaveToolStripMenuItem.PerformClick()
         WaitFor(Function() File.ReadAllLines(PatchLog).Length > logged)
         Dim pat = Directory.GetFiles(Folder, "Spectra30_1_*.PAT").Single()
